@@ -1,0 +1,79 @@
+Public Class frmMain
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call
+
+    End Sub
+
+    Private Sub rbtnCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnAssassin.CheckedChanged, rbtnConfiscator.CheckedChanged, rbtnInvestigator.CheckedChanged, rbtnOperative.CheckedChanged, rbtnLogistics.CheckedChanged, rbtnThug.CheckedChanged, rbtnSecurity.CheckedChanged, rbtnCitizen.CheckedChanged
+        Me.Cursor = Cursors.WaitCursor
+        Call GetAgent()
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    Private Sub GetAgent()
+        Dim bla As Object
+
+        AGENT_COUNT += 1
+
+        NPC = New NonPlayerCharacter
+
+        ' The first checked button wins; if none is checked, AGENT_TYPE keeps its previous value.
+        Select Case True
+            Case rbtnAssassin.Checked
+                ' Strip the mnemonic ampersand, e.g. "&Security/Police" becomes "Security/Police".
+                AGENT_TYPE = rbtnAssassin.Text.Replace("&", "")
+            Case rbtnConfiscator.Checked
+                AGENT_TYPE = rbtnConfiscator.Text.Replace("&", "")
+            Case rbtnInvestigator.Checked
+                AGENT_TYPE = rbtnInvestigator.Text.Replace("&", "")
+            Case rbtnOperative.Checked
+                AGENT_TYPE = rbtnOperative.Text.Replace("&", "")
+            Case rbtnLogistics.Checked
+                AGENT_TYPE = rbtnLogistics.Text.Replace("&", "")
+            Case rbtnThug.Checked
+                AGENT_TYPE = rbtnThug.Text.Replace("&", "")
+            Case rbtnSecurity.Checked
+                AGENT_TYPE = rbtnSecurity.Text.Replace("&", "")
+            Case rbtnCitizen.Checked
+                AGENT_TYPE = rbtnCitizen.Text.Replace("&", "")
+        End Select
+
+
+        bla = New frmTraits
+        ' Hide rather than close, because closing this form exits the whole application.
+        Me.Hide()
+        bla.Owner = Me
+        bla.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Every category starts unchecked, so the first click changes only one button and opens a
+    ''' single trait screen.
+    ''' </summary>
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim ctlR As Control
+        For Each ctlR In grpAgentTypes.Controls
+            If TypeOf ctlR Is RadioButton Then
+                Dim rbtn As RadioButton = ctlR
+                rbtn.Checked = False
+            End If
+        Next
+    End Sub
+
+    Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        ' Ends the application even while other forms are still open.
+        Application.Exit()
+    End Sub
+
+    Private Sub btnMaintain_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMaintain.Click
+        Dim frmMain As New frmMaintainTables
+        frmMain.Show()
+    End Sub
+
+End Class

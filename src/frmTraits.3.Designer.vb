@@ -1,0 +1,4 @@
+Partial Class frmTraits
+    Inherits System.Windows.Forms.Form
+
+End Class
