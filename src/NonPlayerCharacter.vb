@@ -922,6 +922,104 @@ Public Class NonPlayerCharacter
         Return i
     End Function
     ''' <summary>
+    ''' Writes the character sheet as text to charfileName. The caller copies every box into this
+    ''' object first; weapons is Nothing when none was picked. nWeapon, Equipment and NumOfAOKs
+    ''' are filled on the way.
+    ''' </summary>
+    Public Sub PrintSheet(ByVal weapons As DataTable, ByVal generalEquipment As IList, ByVal specialtyEquipment As IList, ByVal aoks As Control.ControlCollection)
+        Dim primaryNames() As String = {"Physical Strength", "Charm", "Willpower", "Courage", "Knowledge", "Coordination"}
+        Dim secondaryNames() As String = {"Offense", "Deception", "Evasion", "Deactivation", "Observation", "Shock Resistance", "Gambling Value", "Movement Value", "Life Level", "Wellness", "Balance"}
+        Dim tertiaryNames() As String = {"Perception", "Hand to Hand Combat Value", "Surprise Value"}
+        Dim sheet As New System.IO.StreamWriter(charfileName)
+        Dim i As Integer
+
+        sheet.WriteLine("Name: " & Name)
+        sheet.WriteLine("Agent Type: " & Bureau)
+        sheet.WriteLine("Level: " & Level)
+        sheet.WriteLine()
+        sheet.WriteLine("Gender: " & Gender)
+        sheet.WriteLine("Hair Color: " & HairColor)
+        sheet.WriteLine("Race: " & Race)
+        sheet.WriteLine("Height: " & Height)
+        sheet.WriteLine("Weight: " & Weight)
+        sheet.WriteLine("Age: " & Age)
+        sheet.WriteLine("Handedness: " & Handedness)
+        sheet.WriteLine("Glasses: " & Glasses)
+        sheet.WriteLine("Coordination Loss w/o Glasses: " & PercentLossGlasses)
+        sheet.WriteLine("Physique: " & Physique)
+        sheet.WriteLine("Military Branch: " & MilitaryBranch)
+        sheet.WriteLine("Military Rank: " & MilitaryRank)
+
+        sheet.WriteLine()
+        sheet.WriteLine("Primary Traits")
+        For i = 0 To 5
+            sheet.WriteLine("  " & primaryNames(i) & ": " & primaryTraits(i))
+        Next
+        sheet.WriteLine("Secondary Traits")
+        For i = 0 To 10
+            sheet.WriteLine("  " & secondaryNames(i) & ": " & secondaryTraits(i))
+        Next
+        sheet.WriteLine("Tertiary Traits")
+        For i = 0 To 2
+            sheet.WriteLine("  " & tertiaryNames(i) & ": " & tertiaryTraits(i))
+        Next
+
+        ' Slot 1 holds the native language; slot 0 is never used.
+        sheet.WriteLine()
+        sheet.WriteLine("Languages")
+        For i = 1 To NumOfLanguages
+            sheet.WriteLine("  " & languages(i) & ": " & languageScores(i) & IIf(i = 1, " (Native)", ""))
+        Next
+
+        sheet.WriteLine()
+        sheet.WriteLine("Areas of Knowledge")
+        NumOfAOKs = 0
+        For Each cbx As CheckBox In aoks
+            If cbx.Checked Then
+                NumOfAOKs += 1
+                sheet.WriteLine("  " & cbx.Tag & ": " & GetAOKScore())
+            End If
+        Next
+
+        sheet.WriteLine()
+        sheet.WriteLine("Weapons (Name | A | WS | WSMod | BS | PWV | BA | RM | Rate | Ammo | HWV | Decep)")
+        If Not weapons Is Nothing Then
+            ReDim nWeapon(weapons.Rows.Count - 1)
+            For i = 0 To weapons.Rows.Count - 1
+                With nWeapon(i)
+                    .Name = weapons.Rows(i)(0).ToString
+                    .a = weapons.Rows(i)(1).ToString
+                    .WS = weapons.Rows(i)(2).ToString
+                    .WSMod = weapons.Rows(i)(3).ToString
+                    .BS = weapons.Rows(i)(4).ToString
+                    .PWV = weapons.Rows(i)(5).ToString
+                    .BA = weapons.Rows(i)(6).ToString
+                    .RM = weapons.Rows(i)(7).ToString
+                    .Rate = weapons.Rows(i)(8).ToString
+                    .Ammo = weapons.Rows(i)(9).ToString
+                    .HWV = weapons.Rows(i)(10).ToString
+                    .Decep = weapons.Rows(i)(11).ToString
+                    sheet.WriteLine("  " & String.Join(" | ", New String() {.Name, .a, .WS, .WSMod, .BS, .PWV, .BA, .RM, .Rate, .Ammo, .HWV, .Decep}))
+                End With
+            Next
+        End If
+
+        ' General items come first in Equipment, then the specialty ones.
+        ReDim Equipment(generalEquipment.Count + specialtyEquipment.Count - 1)
+        sheet.WriteLine()
+        sheet.WriteLine("General Equipment")
+        For i = 0 To generalEquipment.Count - 1
+            Equipment(i) = generalEquipment(i).ToString
+            sheet.WriteLine("  " & Equipment(i))
+        Next
+        sheet.WriteLine("Specialty Equipment")
+        For i = 0 To specialtyEquipment.Count - 1
+            Equipment(generalEquipment.Count + i) = specialtyEquipment(i).ToString
+            sheet.WriteLine("  " & Equipment(generalEquipment.Count + i))
+        Next
+        sheet.Close()
+    End Sub
+    ''' <summary>
     ''' Ranks run highest first and are spelled exactly as updateMilitaryRank returns them, so
     ''' edit both together. Army has 15 entries and the other branches 16. "N/A" or any other
     ''' branch string returns Nothing.
