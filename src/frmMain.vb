@@ -67,7 +67,9 @@ Public Class frmMain
     End Sub
 
     Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        ' Ends the application even while other forms are still open.
+        ' Ends the application even while other forms are still open. The handler detaches itself
+        ' first, since Application.Exit raises Closing on every open form again.
+        RemoveHandler Me.Closing, AddressOf frmMain_Closing
         Application.Exit()
     End Sub
 

@@ -18,6 +18,8 @@ Partial Public Class frmTraits
     ''' hides the form instead of closing it.
     ''' </summary>
     Private Sub frmTraits_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        ' Detached first, since Application.Exit raises Closing on every open form again.
+        RemoveHandler Me.Closing, AddressOf frmTraits_Closing
         Application.Exit()
     End Sub
 
