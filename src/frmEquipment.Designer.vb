@@ -202,7 +202,7 @@ Partial Class frmEquipment
     '
     'cboBureau
     '
-    Me.cboBureau.Items.AddRange(New Object() {"Assassin", "Confiscator", "Investigator", "Operations", "Logistics", "Security/Police", "Thug", "All"})
+    Me.cboBureau.Items.AddRange(New Object() {"Assassin", "Confiscator", "Investigator", "Operative", "Logistics", "Security/Police", "Thug", "All"})
     Me.cboBureau.Location = New System.Drawing.Point(344, 120)
     Me.cboBureau.Name = "cboBureau"
     Me.cboBureau.Size = New System.Drawing.Size(121, 21)
