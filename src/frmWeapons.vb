@@ -154,7 +154,7 @@ Public Class frmWeapons
                 ' The range modifier boxes sit inside GroupBox1, so the form-level loop does not
                 ' reach them.
                 For Each ctl In c.Controls
-                    ctl.Text = ""
+                    If TypeOf ctl Is TextBox Then ctl.Text = ""
                 Next
             End If
 
