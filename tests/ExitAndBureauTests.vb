@@ -21,11 +21,7 @@ Public Class ExitAndBureauTests
 
     <Fact>
     Public Sub EquipmentKeptForTheOperativeBureauIsRolledForAnOperative()
-        Dim tables As New frmMain
-        tables.Show()
-        tables.btnMaintain.PerformClick()
-        Dim maintain As frmMaintainTables = Application.OpenForms.OfType(Of frmMaintainTables)().Single()
-        maintain.btnEquipment.PerformClick()
+        OpenMaintenance().btnEquipment.PerformClick()
         Dim equipment As frmEquipment = Application.OpenForms.OfType(Of frmEquipment)().Single()
         equipment.txtName.Text = "Field Radio"
         ' Above 100, so every roll is under it.

@@ -9,7 +9,7 @@ Imports System.Reflection
 Public MustInherit Class FormTest
     Implements IDisposable
 
-    Protected ReadOnly DataFolder As String = Path.Combine(Path.GetTempPath(), "npcgen-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly DataFolder As String = Path.Combine(Path.GetTempPath(), "npcgen-" & Guid.NewGuid().ToString("N"))
     Protected ReadOnly Messages As New List(Of String)
     ' The button pressed on the next message box.
     Protected Answer As String = "OK"
@@ -46,10 +46,24 @@ Public MustInherit Class FormTest
         Return Application.OpenForms.OfType(Of frmTraits)().Last()
     End Function
 
+    ' Opens the table screen from a new main window.
+    Protected Function OpenMaintenance() As frmMaintainTables
+        Dim main As New frmMain
+        main.Show()
+        main.btnMaintain.PerformClick()
+        Return Application.OpenForms.OfType(Of frmMaintainTables)().Single()
+    End Function
+
     ' Raises a protected On... method of a control, as Windows Forms does for the user's action
     ' (a double-click, leaving a box, a repaint).
     Protected Shared Sub Raise(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {args})
+    End Sub
+
+    ' Types a level and leaves the box, which runs its check.
+    Protected Shared Sub TypeLevel(ByVal generator As frmTraits, ByVal level As String)
+        generator.txtLevel.Text = level
+        Raise(generator.txtLevel, "OnValidating", New System.ComponentModel.CancelEventArgs)
     End Sub
 
     ' Shows a tab of the generator and repaints it, which runs its Paint handler.

@@ -36,4 +36,44 @@ Public Class PrintTests
         End With
     End Sub
 
+    <Fact>
+    Public Sub PrintTabFlagsEachMissingPartAndEnablesGetCharacterOnlyWhenNoneIsLeft()
+        Dim generator As frmTraits = OpenGenerator("rbtnThug")
+        With generator
+            Dim flagged = Function() .grpConditions.Controls.OfType(Of CheckBox)().Where(Function(cbx) cbx.Checked).Select(Function(cbx) cbx.Name).OrderBy(Function(name) name)
+
+            ShowTab(generator, .tabCharSheet)
+            Assert.Equal(New String() {"cbxLevel", "cbxPrimary"}, flagged())
+            Assert.False(.btnGetCharSheet.Enabled)
+
+            ' Knowledge 35 gives four areas of knowledge and two languages.
+            .txtPhysicalStrength.Text = "70"
+            .txtCharm.Text = "61"
+            .txtWillpower.Text = "80"
+            .txtCourage.Text = "50"
+            .txtKnowledge.Text = "35"
+            .txtCoordination.Text = "59"
+            TypeLevel(generator, "3")
+            ShowTab(generator, .tabCharSheet)
+            Assert.Equal(New String() {"cbxLanguages", "cbxPosAOK"}, flagged())
+            Assert.False(.btnGetCharSheet.Enabled)
+
+            For Each cbx As CheckBox In New CheckBox() {.cbxLaw, .cbxBotany, .cbxPhysics, .cbxReligion, .cbxGeology}
+                cbx.Checked = True
+            Next
+            .txtLang1.Text = "Greek"
+            .txtLang1Score.Text = "90"
+            .txtLang2.Text = "Dutch"
+            ShowTab(generator, .tabCharSheet)
+            Assert.Equal(New String() {"cbxLanguages", "cbxNegAOK"}, flagged())
+            Assert.False(.btnGetCharSheet.Enabled)
+
+            .cbxGeology.Checked = False
+            .txtLang2Score.Text = "55"
+            ShowTab(generator, .tabCharSheet)
+            Assert.Empty(flagged())
+            Assert.True(.btnGetCharSheet.Enabled)
+        End With
+    End Sub
+
 End Class
