@@ -7,8 +7,6 @@ Namespace AxMSMask
         Inherits System.Windows.Forms.TextBox
         Implements System.ComponentModel.ISupportInitialize
 
-        Private _Mask As String = ""
-
         ' The control's text.
         Public Property CtlText() As String
             Get
@@ -29,14 +27,7 @@ Namespace AxMSMask
             End Set
         End Property
 
-        Public Property Mask() As String
-            Get
-                Return _Mask
-            End Get
-            Set(ByVal Value As String)
-                _Mask = Value
-            End Set
-        End Property
+        Public Property Mask() As String = ""
 
         ' The saved ActiveX state; there is none to restore, so Nothing is accepted and ignored.
         Public Property OcxState() As System.Windows.Forms.AxHost.State
