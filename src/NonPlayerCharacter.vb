@@ -566,7 +566,7 @@ Public Class NonPlayerCharacter
             Case "THU", "TAU", "TLU", "TAS", "AHU", "AAU", "ALU", "AAS", "SHU", "SAU", "SLU"
                 NPCMod.NPC.Physique = "Mesomorphic"
                 Return "Mesomorphic"
-            Case "THS", "TLS", "TAA", "AHS", "AHA", "AAA", "AAL", "AAW", "ALS", "SHS", "SAS", "SAA", "SLS", "SLW"
+            Case "THS", "TLS", "TAA", "AHS", "AHA", "AAA", "ALA", "AAW", "ALS", "SHS", "SAS", "SAA", "SLS", "SLW"
                 NPCMod.NPC.Physique = "Average"
                 Return "Average"
             Case "TLA", "TAW", "TLW", "ALW", "SLA"
@@ -627,7 +627,7 @@ Public Class NonPlayerCharacter
                 ' and up) more often. aoks 4 rolls 1 to 75, which tops out at the 70 to 75
                 ' enlisted band.
                 Select Case aoks
-                    Case aoks > 15
+                    Case Is > 15
                         Rank = DieRoll(100)
                     Case 14
                         Rank = DieRoll(99)

@@ -129,7 +129,7 @@ Partial Class frmEquipment
     Me.Bureau.Format = ""
     Me.Bureau.FormatInfo = Nothing
     Me.Bureau.MappingName = ""
-    Me.Bureau.NullText = "Associated Bureau"
+    Me.Bureau.HeaderText = "Associated Bureau"
     Me.Bureau.Width = 150
     '
     'txtName

@@ -101,7 +101,7 @@ Public Class frmEquipment
     Dim i As Integer
 
     dt = dgEquipment.DataSource
-    For i = 0 To dt.Rows.Count
+    For i = 0 To dt.Rows.Count - 1
       With dgEquipment
         If .IsSelected(i) Then
           txtName.Text = IIf(IsDBNull(.Item(i, 0)), "", .Item(i, 0))
@@ -172,7 +172,7 @@ Public Class frmEquipment
     ' The row is found by the name as currently typed, and only the first match is updated.
     If equipview.Count > 0 Then
       equipview.Item(0).Item(0) = txtName.Text
-      equipview.Item(0).Item(1) = txtPercent.Text
+      equipview.Item(0).Item(1) = IIf(txtPercent.Text = "", 100, txtPercent.Text)
       equipview.Item(0).Item(2) = cboBureau.Text
     End If
     equiptable.AcceptChanges()

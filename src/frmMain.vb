@@ -11,6 +11,8 @@ Public Class frmMain
     End Sub
 
     Private Sub rbtnCheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtnAssassin.CheckedChanged, rbtnConfiscator.CheckedChanged, rbtnInvestigator.CheckedChanged, rbtnOperative.CheckedChanged, rbtnLogistics.CheckedChanged, rbtnThug.CheckedChanged, rbtnSecurity.CheckedChanged, rbtnCitizen.CheckedChanged
+        ' Also raised for the button being unchecked; only the newly checked one opens a generator.
+        If Not sender.Checked Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
         Call GetAgent()
         Me.Cursor = Cursors.Default

@@ -123,7 +123,7 @@ Partial Public Class frmTraits
         End If
 
         If Not dgSelectedWeapons.DataSource Is Nothing AndAlso _
-            dgSelectedWeapons.DataSource.rows.count > NPC.NumberOfWeapons Then
+            dgSelectedWeapons.DataSource.rows.count >= NPC.NumberOfWeapons Then
             MessageBox.Show("All weapons have been selected.", "No More Slots Available", MessageBoxButtons.OK)
             Exit Sub
         End If
@@ -477,9 +477,9 @@ Partial Public Class frmTraits
             With NPC
                 .Name = txtName.Text
                 .Bureau = txtBureau.Text
-                ' Every level and trait box must hold a number from here on, since CInt raises an
-                ' error on blank text.
-                .Level = CInt(txtLevel.Text)
+                ' A blank level is stored as 0. Every trait box must hold a number from here on,
+                ' since CInt raises an error on blank text.
+                .Level = CInt(IIf(txtLevel.Text <> "", txtLevel.Text, 0))
                 .Gender = cboGender.Text
                 .HairColor = cboHairColor.Text
                 .Race = cboRace.Text

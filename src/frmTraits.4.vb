@@ -4,6 +4,7 @@ Partial Public Class frmTraits
     Inherits System.Windows.Forms.Form
 
     Private Sub txtKnowledge_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtKnowledge.TextChanged
+        ErrorProvider1.SetError(sender, "")
         ' Try to convert value into a primary trait
         If sender.text <> "" Then
             ' Make sure it is numeric
@@ -42,8 +43,8 @@ Partial Public Class frmTraits
             If TypeOf myControl Is TextBox Then
                 ' Name boxes carry whole-number tags and score boxes carry n.1, so the +0.1 keeps
                 ' score box n with name box n. For example, with 3 languages, tags up to 3.1 are
-                ' shown. Boxes tagged 1 are left as they are.
-                If ((myControl.Tag > 1) And (myControl.Tag <= NPC.NumOfLanguages + 0.1)) Then
+                ' shown.
+                If ((myControl.Tag >= 1) And (myControl.Tag <= NPC.NumOfLanguages + 0.1)) Then
                     myControl.Visible = True
                 End If
             End If
@@ -75,6 +76,8 @@ Partial Public Class frmTraits
     End Sub
 
     Private Sub btnRandomLanguages_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRandomLanguages.Click
+        ' With no knowledge there are no language boxes to fill.
+        If NPC.NumOfLanguages = 0 Then Exit Sub
         ' Need to make sure that the primary language shows up first
         Dim languagesKnown() As Boolean = NPC.GetLanguages()       ' List of languages that can be spoken
         ' Slot 0 is kept for the primary language, which is why the counter starts at 1.

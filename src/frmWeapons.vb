@@ -97,7 +97,7 @@ Public Class frmWeapons
         Dim mods() As String
         Dim sMods As String
 
-        For iRowNum As Integer = 0 To dt.Rows.Count
+        For iRowNum As Integer = 0 To dt.Rows.Count - 1
             With dgWeapons
                 If .IsSelected(iRowNum) Then
                     txtWeaponName.Text = IIf(IsDBNull(.Item(iRowNum, 0)), "", .Item(iRowNum, 0))
@@ -106,8 +106,10 @@ Public Class frmWeapons
                     txtPWV.Text = IIf(IsDBNull(.Item(iRowNum, 5)), "", .Item(iRowNum, 5))
 
                     sMods = IIf(IsDBNull(.Item(iRowNum, 7)), "", .Item(iRowNum, 7))
-                    ' Split order must match the order the modifiers are joined in on save.
+                    ' Split order must match the order the modifiers are joined in on save. Missing
+                    ' parts, as in an empty column, leave their boxes empty.
                     mods = sMods.Split("/")
+                    ReDim Preserve mods(3)
 
                     txtPB.Text = mods(0)
                     txtShort.Text = mods(1)

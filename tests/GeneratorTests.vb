@@ -204,10 +204,15 @@ Public Class GeneratorTests
     Public Sub KnowledgeSetsTheLanguagesAndRandomLanguagesScoreThemUnderTheNativeOne()
         Dim generator As frmTraits = OpenGenerator("rbtnConfiscator")
         With generator
+            ' With no knowledge there is no language to roll; the native box shows once knowledge is typed.
+            ShowTab(generator, .tabLanguages)
+            .btnRandomLanguages.PerformClick()
+            Assert.Equal("", .txtLang1.Text)
+
             .txtKnowledge.Text = "60"
             ShowTab(generator, .tabLanguages)
             Assert.Equal("3", .txtNumOfLanguages.Text)
-            Assert.True(.txtLang3.Visible AndAlso .txtLang3Score.Visible)
+            Assert.True(.txtLang1.Visible AndAlso .txtLang3.Visible AndAlso .txtLang3Score.Visible)
             Assert.False(.txtLang4.Visible OrElse .txtLang4Score.Visible)
 
             ' Often enough to see the cap at the native score and the floor of 40 at work.

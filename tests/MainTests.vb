@@ -34,6 +34,13 @@ Public Class MainTests
         Assert.Equal(weapons.Tables(0).Rows(0)("WeaponName"), generator.dgWeapons(0, 0))
         Assert.Equal(ItemNames("Equipment.xml"), generator.lstGeneralEquipment.Items.Cast(Of String)())
         Assert.Equal(ItemNames("SpecialEquipment.xml"), generator.lstSpecialtyEquipment.Items.Cast(Of String)())
+
+        ' Another type on the same window unchecks the first: one more generator, not two.
+        Dim count As Integer = AGENT_COUNT
+        CType(generator.Owner, frmMain).rbtnThug.PerformClick()
+        Assert.Equal(2, Application.OpenForms.OfType(Of frmTraits)().Count())
+        Assert.Equal(count + 1, AGENT_COUNT)
+        Assert.Equal("Thug", AGENT_TYPE)
     End Sub
 
 End Class

@@ -36,9 +36,20 @@ Public Class MaintenanceTests
 
     <Fact>
     Public Sub WeaponsAreAddedLoadedModifiedAndRemovedInTheFile()
+        Dim data As New DataSet
+        data.ReadXml("Weapons.xml")
+        data.Tables(0).Rows(0)("RM") = DBNull.Value
+        data.WriteXml("Weapons.xml")
         OpenMaintenance().btnWeapons.PerformClick()
         Dim weapons As frmWeapons = Application.OpenForms.OfType(Of frmWeapons)().Single()
         With weapons
+            ' A row with no range modifiers loads with those boxes empty.
+            .dgWeapons.Select(0)
+            Raise(.dgWeapons, "OnDoubleClick", EventArgs.Empty)
+            Assert.Equal(data.Tables(0).Rows(0)("WeaponName"), .txtWeaponName.Text)
+            Assert.Equal("", .txtLong.Text)
+            .btnClear.PerformClick()
+
             .txtWeaponName.Text = "Dart Gun"
             .txtA.Text = "5"
             .cboWS.Text = "F"

@@ -73,6 +73,12 @@ Public Class PrintTests
             ShowTab(generator, .tabCharSheet)
             Assert.Empty(flagged())
             Assert.True(.btnGetCharSheet.Enabled)
+
+            ' A level refused after the tab was checked still lets the sheet be written.
+            TypeLevel(generator, "25")
+            .btnGetCharSheet.PerformClick()
+            Assert.True(File.Exists(NPC.charfileName))
+            Assert.Equal(Cursors.Default, .Cursor)
         End With
     End Sub
 

@@ -21,12 +21,24 @@ Public Class RulesTests
         For Each c As Object() In New Object()() {New Object() {"T", "A", 80, "Mesomorphic"}, New Object() {"A", "A", 91, "Mesomorphic"}, _
                                                   New Object() {"S", "L", 49, "Average"}, New Object() {"A", "A", 50, "Average"}, _
                                                   New Object() {"T", "L", 74, "Ectomorphic"}, New Object() {"S", "A", 40, "Endomorphic"}, _
-                                                  New Object() {"T", "H", 90, "Average"}, New Object() {"T", "H", 75, "Average"}}
+                                                  New Object() {"T", "H", 90, "Average"}, New Object() {"T", "H", 75, "Average"}, _
+                                                  New Object() {"A", "L", 60, "Average"}}
             NPC.PhysiqueHeight = c(0)
             NPC.PhysiqueWeight = c(1)
             NPC.primaryTraits(0) = c(2)
             Assert.Equal(c(3), NPC.updatePhysique())
             Assert.Equal(c(3), NPC.Physique)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub TheLowestAgeRollGivesTheLowestMilitaryRank()
+        NPC = New NonPlayerCharacter
+        ' Age 16 always rolls 1 on a d1, which halves to 0: no rank die, so the lowest rank.
+        NPC.Age = "16"
+        NPC.MilitaryBranch = "Navy"
+        For i As Integer = 1 To 30
+            Assert.Equal("Sea. Recruit", NPC.updateMilitaryRank())
         Next
     End Sub
 
