@@ -529,8 +529,4 @@ Partial Public Class frmTraits
         Me.Cursor = Cursors.Default
     End Sub
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
 End Class

@@ -1,4 +1,0 @@
-Partial Class frmTraits
-    Inherits System.Windows.Forms.Form
-
-End Class
