@@ -253,7 +253,7 @@ Public Class NonPlayerCharacter
     Private Sub UnderFortyHandler(ByVal s As Integer)
         Dim a As Integer
         Do
-            a = Int(DieRoll(100))
+            a = DieRoll(100)
         Loop Until a >= 40
         primaryTraits(s) = a
     End Sub
@@ -604,11 +604,11 @@ Public Class NonPlayerCharacter
     Public Function updateMilitaryRank()
         ' Needs Age and MilitaryBranch set first. With Age 22 to 42 this rolls 1 to 7 at least
         ' and 1 to 27 at most. The halving below rounds half to even, so a roll of 9 gives
-        ' aoks 4.
-        Dim myAge As Short = DieRoll(CDbl(NPCMod.NPC.Age) - 15)
+        ' seniority 4.
+        Dim serviceYears As Short = DieRoll(CDbl(NPCMod.NPC.Age) - 15)
         Dim Rank As Short
         Dim Branch As Short
-        Dim aoks As Short = myAge / 2
+        Dim seniority As Short = serviceYears / 2
         If NPCMod.NPC.Age <> Nothing Then
             If NPCMod.NPC.MilitaryBranch = "N/A" Then
                 Return "N/A"
@@ -623,10 +623,10 @@ Public Class NonPlayerCharacter
                     Case "Navy"
                         Branch = 4
                 End Select
-                ' A larger aoks raises the die size, so older NPCs reach the officer bands (91
-                ' and up) more often. aoks 4 rolls 1 to 75, which tops out at the 70 to 75
-                ' enlisted band.
-                Select Case aoks
+                ' A larger seniority raises the die size, so older NPCs reach the officer bands
+                ' (91 and up) more often. Seniority 4 rolls 1 to 75, which tops out at the 70 to
+                ' 75 enlisted band.
+                Select Case seniority
                     Case Is > 15
                         Rank = DieRoll(100)
                     Case 14
@@ -723,7 +723,7 @@ Public Class NonPlayerCharacter
                         ElseIf Branch = 4 Then
                             Return "Senior Chief Petty Officer"
                         End If
-                    Case 82 To 851
+                    Case 82 To 85
                         If Branch = 1 Then
                             Return "Master Sgt."
                         ElseIf Branch = 2 Then
@@ -893,16 +893,16 @@ Public Class NonPlayerCharacter
     Public Function GetLanguages() As Boolean()
         Dim languageRoll As Integer
         Dim Language(Me.languageChoices.GetUpperBound(0)) As Boolean
-        Dim variance As Integer
-        For variance = 0 To NPCMod.NPC.NumOfLanguages - 1
+        Dim pick As Integer
+        For pick = 0 To NPCMod.NPC.NumOfLanguages - 1
             languageRoll = DieRoll(Me.languageChoices.GetUpperBound(0) + 1)
-            If variance = 0 Then
+            If pick = 0 Then
                 PrimaryLanguage = languageRoll - 1
             End If
             If Language(languageRoll - 1) = False Then
                 Language(languageRoll - 1) = True
             Else
-                variance -= 1
+                pick -= 1
             End If
         Next
         Return Language
