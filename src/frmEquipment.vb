@@ -51,7 +51,7 @@ Public Class frmEquipment
     equiprow.Item(0) = txtName.Text
     ' A blank percent is stored as 100.
     equiprow.Item(1) = IIf(txtPercent.Text = "", 100, txtPercent.Text)
-    equiprow.Item(2) = IIf(cboBureau.Text = "", "", cboBureau.Text)
+    equiprow.Item(2) = cboBureau.Text
     equiptable.Rows.Add(equiprow)
     equipds.AcceptChanges()
     equipds.WriteXml(System.Configuration.ConfigurationSettings.AppSettings(strfile))

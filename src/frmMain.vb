@@ -19,7 +19,7 @@ Public Class frmMain
     End Sub
 
     Private Sub GetAgent()
-        Dim bla As Object
+        Dim traitsForm As frmTraits
 
         AGENT_COUNT += 1
 
@@ -47,11 +47,11 @@ Public Class frmMain
         End Select
 
 
-        bla = New frmTraits
+        traitsForm = New frmTraits
         ' Hide rather than close, because closing this form exits the whole application.
         Me.Hide()
-        bla.Owner = Me
-        bla.Show()
+        traitsForm.Owner = Me
+        traitsForm.Show()
     End Sub
 
     ''' <summary>
@@ -76,8 +76,8 @@ Public Class frmMain
     End Sub
 
     Private Sub btnMaintain_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMaintain.Click
-        Dim frmMain As New frmMaintainTables
-        frmMain.Show()
+        Dim maintainForm As New frmMaintainTables
+        maintainForm.Show()
     End Sub
 
 End Class

@@ -198,8 +198,6 @@ Partial Public Class frmTraits
     End Sub
 
     Private Sub RandomUpdate(ByVal charcontrol As String)
-        Dim currRoll As Short = CShort(NPC.DieRoll(100))
-
         Select Case charcontrol
             Case "cboGender"
                 With NPC
@@ -262,7 +260,7 @@ Partial Public Class frmTraits
                 End With
             Case "cboGlasses"
                 ' The list index is one less than the roll, so a roll of 1 selects the first item.
-                cboGlasses.SelectedIndex = CInt(Int(NPC.DieRoll(4) - 1))
+                cboGlasses.SelectedIndex = NPC.DieRoll(4) - 1
                 Call updateGlasses()
         End Select
     End Sub

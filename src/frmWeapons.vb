@@ -75,7 +75,7 @@ Public Class frmWeapons
     End Sub
 
     Private Sub frmWeapons_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ds As dataset = New dataset
+        Dim ds As DataSet = New DataSet
 
         ds.ReadXml(ConfigurationSettings.AppSettings("WeaponsFile"))
 
@@ -102,7 +102,7 @@ Public Class frmWeapons
                 If .IsSelected(iRowNum) Then
                     txtWeaponName.Text = IIf(IsDBNull(.Item(iRowNum, 0)), "", .Item(iRowNum, 0))
                     txtA.Text = IIf(IsDBNull(.Item(iRowNum, 1)), "", .Item(iRowNum, 1))
-                    cboWS.text = IIf(IsDBNull(.Item(iRowNum, 2)), "", .Item(iRowNum, 2))
+                    cboWS.Text = IIf(IsDBNull(.Item(iRowNum, 2)), "", .Item(iRowNum, 2))
                     txtPWV.Text = IIf(IsDBNull(.Item(iRowNum, 5)), "", .Item(iRowNum, 5))
 
                     sMods = IIf(IsDBNull(.Item(iRowNum, 7)), "", .Item(iRowNum, 7))
